@@ -778,5 +778,106 @@ Partial Public Class Form1
 
     End Sub
 
+    ''' <summary>
+    ''' Reads the size of the image at Comando, without keeping the file open, and writes its DXF.
+    ''' </summary>
+    Public Sub EMPtoDXF()
+        BitMap = New Bitmap(Comando)
+        Label3.Text = BitMap.Width
+        Label4.Text = BitMap.Height
+        BitMap.Dispose()
+        TextBox1.Text = Comando
+        ListaLayer.Items.Clear()
+        GeneraDXF()
+    End Sub
+
+    Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
+        OpenFileDialog1.Filter = "Estratto di mappa (*.EMP)|*.EMP"
+        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
+        ' The image sits beside the extract, with the same name.
+        Comando = System.IO.Path.ChangeExtension(OpenFileDialog1.FileName, "PNG")
+        EMPtoDXF()
+    End Sub
+
+    Private Sub Button8_Click(sender As Object, e As EventArgs) Handles Button8.Click
+        OpenFileDialog1.Filter = "Proposta di aggiornamento (*.PDF;*.DAT)|*.PDF;*.DAT"
+        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
+        Comando = OpenFileDialog1.FileName
+        EsplodiModulistica()
+    End Sub
+
+    ' The DXF writers below fill ListaLayer, ListaCase and ListaEntita with one item per DXF line,
+    ' group code then value, from the globals of Module1.
+
+    ''' <summary>
+    ''' Adds the layer NomeDelLayer to the LAYER table, once a drawing. SpessoreLayer is the
+    ''' lineweight of that layer only.
+    ''' </summary>
+    Public Sub AggiungiLayer()
+        Dim Spessore As String = Trim(SpessoreLayer)
+
+        SpessoreLayer = ""
+        If InStr(TuttiILayer, "|" & NomeDelLayer & "|") > 0 Then Exit Sub
+        TuttiILayer = TuttiILayer & "|" & NomeDelLayer & "|"
+
+        ListaLayer.Items.AddRange(New Object() {"0", "LAYER", "100", "AcDbSymbolTableRecord", "100", "AcDbLayerTableRecord",
+            "2", NomeDelLayer, "70", BloccatoSiNo, "62", ColoreLayer, "6", "CONTINUOUS"})
+        If Spessore <> "" Then ListaLayer.Items.AddRange(New Object() {"370", Spessore})
+    End Sub
+
+    ''' <summary>
+    ''' The layers of points, descriptions and measures. ESTRATTO stands in the first template.
+    ''' </summary>
+    Public Sub LayerCanonici()
+        Dim Nome As Object
+
+        ColoreLayer = "7"
+        BloccatoSiNo = "0"
+        For Each Nome In Split("ESTRATTO_NP,ESTRATTO_PF,ESTRATTO_L,ESTRATTO_DD,ESTRATTO_MI,RILIEVO_MI,RILIEVO_SC", ",")
+            NomeDelLayer = Nome
+            AggiungiLayer()
+        Next
+    End Sub
+
+    Public Sub AggiungiNumeriPunti()
+        AggiungiTesto(PartZ)
+    End Sub
+
+    Public Sub AggiungiNomeParticella()
+        AggiungiTesto(0)
+    End Sub
+
+    Private Sub AggiungiTesto(Quota As Double)
+        ListaEntita.Items.AddRange(New Object() {"0", "TEXT", "100", "AcDbEntity", "8", NomeDelLayer, "100", "AcDbText",
+            "10", NumeroDXF(PartX), "20", NumeroDXF(PartY), "30", NumeroDXF(Quota), "40", "1.0", "1", NomeParticella, "100", "AcDbText"})
+    End Sub
+
+    Public Sub AggiungiSimboliPunti()
+        ListaEntita.Items.AddRange(New Object() {"0", "POINT", "100", "AcDbEntity", "8", NomeDelLayer, "100", "AcDbPoint",
+            "10", NumeroDXF(PartX), "20", NumeroDXF(PartY), "30", NumeroDXF(PartZ)})
+    End Sub
+
+    Public Sub AggiungiLinee()
+        ListaEntita.Items.AddRange(New Object() {"0", "LINE", "100", "AcDbEntity", "8", NomeDelLayer, "100", "AcDbLine",
+            "10", NumeroDXF(PartX), "20", NumeroDXF(PartY), "11", NumeroDXF(Partx2), "21", NumeroDXF(Party2)})
+    End Sub
+
+    ''' <summary>
+    ''' The head of a closed polyline. GeneraDXF writes its vertices right after it, in the same list.
+    ''' </summary>
+    Public Sub AggiungiPolyLine()
+        Dim Testa() As Object = {"0", "LWPOLYLINE", "100", "AcDbEntity", "8", NomeDelLayer, "100", "AcDbPolyline",
+            "90", CStr(NumeroVerticiPolilinea + 1), "70", "1"}
+
+        If InStr(NomeParticella, "+") > 0 Then
+            ListaCase.Items.AddRange(Testa)
+        Else
+            ListaEntita.Items.AddRange(Testa)
+        End If
+    End Sub
+
+    Private Function NumeroDXF(Valore As Double) As String
+        NumeroDXF = Replace(Trim(Format(Valore, "######0.0000000000000")), ",", ".")
+    End Function
 
 End Class

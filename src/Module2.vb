@@ -41,6 +41,8 @@ Module Module2
 
         Con = Split(Comando, ".")
         If UCase(Con(UBound(Con))) = "PDF" Then
+            ' A proposal left by an earlier file is not this file's.
+            Proposta = ""
             ' Element 0 is the text before the first tag and is skipped. Each chunk is cut at its
             ' closing tag.
             path = Split(Modulistica, "[TAG")
@@ -210,7 +212,7 @@ Module Module2
                 Testo = Leggi1.ReadLine
                 Leggi1.Close()
                 If InStr(Testo, ProfDitta) > 0 Then
-                    NomeEstratto = UCase(path1)
+                    NomeEstratto = path1
                     Exit For
                 End If
             Next
