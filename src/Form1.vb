@@ -787,6 +787,7 @@ Partial Public Class Form1
         Label4.Text = BitMap.Height
         BitMap.Dispose()
         TextBox1.Text = Comando
+        ' A drawing holds only its own layers.
         ListaLayer.Items.Clear()
         GeneraDXF()
     End Sub
