@@ -40,16 +40,12 @@ Public Class PropostaTests
         Return Path.Combine(Cartella, "P")
     End Function
 
-    Private Function Righe(Percorso As String) As String()
-        Return File.ReadAllLines(Percorso)
-    End Function
-
     <Fact>
     Public Sub PropostaPDFInDXF()
         Dim P As String = Esplodi("PDF", Pdf("GEOM.ROSSI MARIO"))
 
         Assert.Equal(Join(Libretto, vbCrLf) & vbCrLf & Join(Aggiornamento, vbCrLf) & vbCrLf, File.ReadAllText(P & ".DAT"))
-        Assert.Equal({"0|AUTOALLESTITO|0|A161|00030|72,102|0|0|0|0|"}.Concat(Punti).Concat(Particelle).Concat({Estratto.Last()}), Righe(P & ".EMP"))
+        Assert.Equal({"0|AUTOALLESTITO|0|A161|00030|72,102|0|0|0|0|"}.Concat(Punti).Concat(Particelle).Concat({Estratto.Last()}), File.ReadAllLines(P & ".EMP"))
         Assert.Equal(File.ReadAllBytes(Path.Combine(DrivePregeoProg, "pregeo", "estratti", "A161_00030.PNG")), File.ReadAllBytes(P & ".PNG"))
         Dim Dxf = LeggiDXF(P & ".DXF")
         Assert.Single(Entita(Dxf, "LWPOLYLINE", "72"))
@@ -64,7 +60,7 @@ Public Class PropostaTests
         Using Immagine As New Bitmap(P & ".PNG")
             Assert.Equal(Finestra.PictureBox5.Image.Size, Immagine.Size)
         End Using
-        Assert.Equal("8|999|1800.00|1000.00|0|", Righe(P & ".EMP").Last())
+        Assert.Equal("8|999|1800.00|1000.00|0|", File.ReadAllLines(P & ".EMP").Last())
         Assert.True(File.Exists(P & ".DXF"))
     End Sub
 
@@ -81,7 +77,7 @@ Public Class PropostaTests
         End Try
 
         Assert.Equal(File.ReadAllBytes(Scelto), File.ReadAllBytes(P & ".PNG"))
-        Assert.Equal("9|INQUADRAMENTO|3000.00|2000.00|1.0|", Righe(P & ".EMP").Last())
+        Assert.Equal("9|INQUADRAMENTO|3000.00|2000.00|1.0|", File.ReadAllLines(P & ".EMP").Last())
         Assert.True(File.Exists(P & ".DXF"))
     End Sub
 
@@ -104,7 +100,7 @@ Public Class PropostaTests
         Dim P As String = Esplodi("DAT", Join(Libretto.Concat(Aggiornamento).ToArray(), vbCrLf) & vbCrLf)
 
         Assert.Contains(Messaggi, Function(M) M.Contains("Vuoi Associare un altro Estratto?"))
-        Assert.Equal({"0|AUTOALLESTITO|0|A161|00030|72,102|0|0|0|0|"}.Concat(Punti).Concat(Particelle).Concat({"8|999|1800.00|1000.00|0|"}), Righe(P & ".EMP"))
+        Assert.Equal({"0|AUTOALLESTITO|0|A161|00030|72,102|0|0|0|0|"}.Concat(Punti).Concat(Particelle).Concat({"8|999|1800.00|1000.00|0|"}), File.ReadAllLines(P & ".EMP"))
         Assert.True(File.Exists(P & ".DXF"))
     End Sub
 
