@@ -322,6 +322,7 @@ Partial Public Class Form1
             Refresh()
 
         End If
+        PartZ = 0
 
         ListBox6.Items.Clear()
 

@@ -145,6 +145,7 @@ Module Module2
             End If
         End If
         Form1.ListBox2.Items.Clear()
+        Form1.ListBox1.Items.Clear()
         path = Split(TestoEMP, Chr(13) & Chr(10))
         path1 = path(0)
         path = Split(path1, "|")

@@ -121,6 +121,8 @@ Public Class EstrattoTests
         Dim Punto = Entita(Dxf, "POINT", "RILIEVO").Single()
         Assert.Equal("1060,1960 5.5", Vertici(Punto) & " " & Val(Valore(Punto, "30")))
         Assert.Equal("1060,1960 1070,1970", Vertici(Entita(Dxf, "LINE", "RILIEVO_L").Single()))
+        ' The extract's own points have no height, whatever the DXC gave its last point.
+        Assert.All(Entita(Dxf, "TEXT").Concat(Entita(Dxf, "POINT")).Where(Function(G) Valore(G, "8").StartsWith("ESTRATTO")), Sub(G) Assert.Equal(0.0, Val(Valore(G, "30"))))
     End Sub
 
 End Class

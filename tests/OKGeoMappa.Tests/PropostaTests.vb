@@ -9,6 +9,8 @@ Public Class PropostaTests
     Private ReadOnly Libretto() As String = {Estratto(0), "1|LIBRETTO|"}
     ' The points, one that the proposal doesn't name, and the proposal.
     Private ReadOnly Aggiornamento() As String = {"6|ESTRATTO DI MAPPA|"}.Concat(Punti).Concat({"8|999|1800.00|1000.00|0|", "6|ESTRATTO DI MAPPA AGGIORNATO|"}).Concat(Particelle).ToArray()
+    ' The EMP of that proposal on GEOM.ROSSI MARIO's extract.
+    Private ReadOnly EMPAtteso() As String = {"0|AUTOALLESTITO|0|A161|00030|72,102|0|0|0|0|"}.Concat(Punti).Concat(Particelle).Concat({Estratto.Last()}).ToArray()
     Private Messaggi As List(Of String)
 
     Public Sub New()
@@ -45,11 +47,26 @@ Public Class PropostaTests
         Dim P As String = Esplodi("PDF", Pdf("GEOM.ROSSI MARIO"))
 
         Assert.Equal(Join(Libretto, vbCrLf) & vbCrLf & Join(Aggiornamento, vbCrLf) & vbCrLf, File.ReadAllText(P & ".DAT"))
-        Assert.Equal({"0|AUTOALLESTITO|0|A161|00030|72,102|0|0|0|0|"}.Concat(Punti).Concat(Particelle).Concat({Estratto.Last()}), File.ReadAllLines(P & ".EMP"))
+        Assert.Equal(EMPAtteso, File.ReadAllLines(P & ".EMP"))
         Assert.Equal(File.ReadAllBytes(Path.Combine(DrivePregeoProg, "pregeo", "estratti", "A161_00030.PNG")), File.ReadAllBytes(P & ".PNG"))
         Dim Dxf = LeggiDXF(P & ".DXF")
         Assert.Single(Entita(Dxf, "LWPOLYLINE", "72"))
         Assert.Single(Entita(Dxf, "LWPOLYLINE", "102+"))
+    End Sub
+
+    <Fact>
+    Public Sub UnUtenteNonRegistratoHaLaPropostaSenzaDXF()
+        Logato = 0
+        For Volta = 1 To 2
+            Dim P As String = Esplodi("PDF", Pdf("GEOM.ROSSI MARIO"))
+
+            Assert.Equal("Comando Attivo solo per Utenti Registrati!", Messaggi.Last())
+            Assert.True(File.Exists(P & ".DAT") And File.Exists(P & ".PNG"))
+            Assert.False(File.Exists(P & ".DXF"))
+            ' The second proposal's EMP holds none of the first's lines.
+            Assert.Equal(EMPAtteso, File.ReadAllLines(P & ".EMP"))
+            File.Delete(P & ".DAT") : File.Delete(P & ".EMP") : File.Delete(P & ".PNG")
+        Next
     End Sub
 
     <Fact>
