@@ -370,6 +370,8 @@ Partial Public Class Form1
                 Next KK
 
             Next Y
+            ' A polygon with no known vertex is not drawn.
+            If NumeroElenco = 0 Then Continue For
 
             NomeDelLayer = NomeParticella
 
@@ -518,13 +520,14 @@ Partial Public Class Form1
 
             LLL = Split(Stringa, " ")
 
-            ' The last matching name wins. An unmatched name keeps the coordinates from the
-            ' previous pair.
+            ' The last matching name wins. NumeroElenco marks the ends found, 1 and 2, and a pair
+            ' with an unmatched name is not drawn.
             For x = 0 To K - 1
 
                 If ELEN(x) = LLL(0) Then
                     PartX = ELEX(x)
                     PartY = ELEY(x)
+                    NumeroElenco = NumeroElenco Or 1
                 End If
 
             Next x
@@ -534,6 +537,7 @@ Partial Public Class Form1
                 If ELEN(x) = LLL(1) Then
                     Partx2 = ELEX(x)
                     Party2 = ELEY(x)
+                    NumeroElenco = NumeroElenco Or 2
                 End If
             Next x
 
@@ -549,7 +553,7 @@ Partial Public Class Form1
             Else
                 NomeDelLayer = "ESTRATTO_MI"
             End If
-            AggiungiLinee()
+            If NumeroElenco = 3 Then AggiungiLinee()
 
         Next w
         Label7.Text = Label7.Text & "."
@@ -652,8 +656,8 @@ Partial Public Class Form1
         ListBox1.Items.Item(PLano + 28) = Label1.Text
 
 
-        ' Only an uppercase ".PNG" is swapped, because Replace here is case-sensitive.
-        NomeBase = Replace(TextBox1.Text, ".PNG", ".DXF")
+        ' The DXF sits beside the image, whatever the case of its extension.
+        NomeBase = System.IO.Path.ChangeExtension(TextBox1.Text, "DXF")
 
 
         Dato = Split(TextBox1.Text, "\")

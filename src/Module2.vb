@@ -195,6 +195,8 @@ Module Module2
         ' later if a matching extract with an image is found.
         Form1.ListBox1.Items.Add(path(UBound(path) - 1))
 
+        ' Each proposal looks for its own extract.
+        NomeEstratto = ""
         If ProfDitta <> "" Then
             ' Any path containing ".EMP" is listed, whatever its case. The first file whose first
             ' line contains ProfDitta wins.
@@ -203,9 +205,6 @@ Module Module2
                     Form1.ListBox2.Items.Add(Estratto)
                 End If
             Next
-            ' This is the only place NomeEstratto is cleared. When ProfDitta is empty, it keeps
-            ' the value left by an earlier call.
-            NomeEstratto = ""
             For j = 0 To Form1.ListBox2.Items.Count - 1
                 path1 = Form1.ListBox2.Items.Item(j)
                 Dim Leggi1 As New System.IO.StreamReader(path1)
@@ -253,8 +252,12 @@ Module Module2
                 path1 = My.Computer.FileSystem.ReadAllText(C1)
                 path = Split(path1, Chr(13) & Chr(10))
                 Form1.ListBox1.Items(Form1.ListBox1.Items.Count - 1) = path(UBound(path) - 1)
+            Else
+                ' An extract with no image beside it gets the blank image, as no extract does.
+                NomeEstratto = ""
             End If
-        Else
+        End If
+        If NomeEstratto = "" Then
             path2 = Split(Comando, ".")
             path2(UBound(path2)) = "PNG"
             Path3 = Join(path2, ".")

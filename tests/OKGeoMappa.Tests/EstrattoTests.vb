@@ -62,6 +62,20 @@ Public Class EstrattoTests
     End Sub
 
     <Fact>
+    Public Sub LImmagineConEstensioneMinuscolaResta()
+        Dim Immagine As String = ScriviEstratto(NuovaCartella(), "X", Estratto, 40, 30)
+        Dim Minuscola As String = Path.ChangeExtension(Immagine, "png")
+        File.Move(Immagine, Minuscola)
+        Logato = 1
+        Converti(Minuscola)
+
+        Assert.True(File.Exists(Path.ChangeExtension(Immagine, "DXF")))
+        Using Bmp As New Bitmap(Minuscola)
+            Assert.Equal(40, Bmp.Width)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub UnUtenteNonRegistratoNonAvraIlDXF()
         Dim Immagine As String = ScriviEstratto(NuovaCartella(), "X", Estratto, 40, 30)
         Logato = 0

@@ -70,15 +70,20 @@ Public Class PropostaTests
     End Sub
 
     <Fact>
-    Public Sub SenzaEstrattoNonAssociatoLImmagineEQuellaVuota()
-        Dim P As String = Esplodi("PDF", Pdf("NESSUNO"))
+    Public Sub SenzaEstrattoNonAssociatoOSenzaLaSuaImmagineLImmagineEQuellaVuota()
+        ' An extract found with no image beside it, then no extract at all.
+        ScriviRighe(Path.Combine(DrivePregeoProg, "pregeo", "estratti", "B222_00041.EMP"), {"0|GEOM.BIANCHI LUCA|0|B222|00041|5|0|0|0|0|"})
+        For Each ProfDitta In {"GEOM.BIANCHI LUCA", "NESSUNO"}
+            Dim P As String = Esplodi("PDF", Pdf(ProfDitta))
 
-        Assert.Contains(Messaggi, Function(M) M.Contains("Vuoi Associare un altro Estratto?"))
-        Using Immagine As New Bitmap(P & ".PNG")
-            Assert.Equal(Finestra.PictureBox5.Image.Size, Immagine.Size)
-        End Using
-        Assert.Equal("8|999|1800.00|1000.00|0|", File.ReadAllLines(P & ".EMP").Last())
-        Assert.True(File.Exists(P & ".DXF"))
+            Assert.Equal(ProfDitta = "NESSUNO", Messaggi.Exists(Function(M) M.Contains("Vuoi Associare un altro Estratto?")))
+            Using Immagine As New Bitmap(P & ".PNG")
+                Assert.Equal(Finestra.PictureBox5.Image.Size, Immagine.Size)
+            End Using
+            Assert.Equal("8|999|1800.00|1000.00|0|", File.ReadAllLines(P & ".EMP").Last())
+            Assert.True(File.Exists(P & ".DXF"))
+            File.Delete(P & ".PNG") : File.Delete(P & ".DXF")
+        Next
     End Sub
 
     <Fact>
@@ -113,7 +118,8 @@ Public Class PropostaTests
 
     <Fact>
     Public Sub LibrettoDATConEstrattoDiMappa()
-        NomeEstratto = ""
+        ' A proposal before it found its extract; the booklet still asks for one.
+        Esplodi("PDF", Pdf("GEOM.ROSSI MARIO"))
         Dim P As String = Esplodi("DAT", Join(Libretto.Concat(Aggiornamento).ToArray(), vbCrLf) & vbCrLf)
 
         Assert.Contains(Messaggi, Function(M) M.Contains("Vuoi Associare un altro Estratto?"))
