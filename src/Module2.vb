@@ -59,19 +59,19 @@ Module Module2
                     Case 1000
                         path2 = Split(path(j), "<nr>")
                         path2(0) = Replace(path2(0), "1000]|", "")
-                        TestoEMP = Join(path2, Chr(13) & Chr(10))
+                        TestoEMP = Join(path2, vbCrLf)
                     Case 1001
                         path2 = Split(path(j), "<nr>")
                         path2(0) = Replace(path2(0), "1001]|", "")
-                        TestoEMP = TestoEMP & Join(path2, Chr(13) & Chr(10))
+                        TestoEMP = TestoEMP & Join(path2, vbCrLf)
                     Case 2000
                         path2 = Split(path(j), "<nr>")
                         path2(0) = Replace(path2(0), "2000]|", "")
-                        Proposta = Join(path2, Chr(13) & Chr(10)) & Chr(13) & Chr(10)
+                        Proposta = Join(path2, vbCrLf) & vbCrLf
                     Case 2001
                         path2 = Split(path(j), "<nr>")
                         path2(0) = Replace(path2(0), "2001]|", "")
-                        Proposta = Proposta & Join(path2, Chr(13) & Chr(10)) & Chr(13) & Chr(10)
+                        Proposta = Proposta & Join(path2, vbCrLf) & vbCrLf
 
                     Case 3000
                         path1 = Replace(path(j), "3000]|", "")
@@ -80,7 +80,7 @@ Module Module2
                         NumProp = path2(0)
                         ProfDitta = path2(2)
 
-                        Istruzioni = Join(path2, Chr(13) & Chr(10))
+                        Istruzioni = Join(path2, vbCrLf)
                     Case 4000
                         path1 = Replace(path(j), "4000]|", "")
                         path2 = Split(path1, "<nr>")
@@ -89,14 +89,14 @@ Module Module2
                             path1 = Replace(path1, "|", "")
                             path2(k) = path1
                         Next
-                        TestoRilievo = Join(path2, Chr(13) & Chr(10))
+                        TestoRilievo = Join(path2, vbCrLf)
                         TestoRilievo = Replace(TestoRilievo, "\", "")
                     Case 5000
 
                         path1 = Replace(path(j), "5000]|", "")
                         path2 = Split(path1, "|")
 
-                        Istruzioni = Istruzioni & Join(path2, Chr(13) & Chr(10))
+                        Istruzioni = Istruzioni & Join(path2, vbCrLf)
                 End Select
 
 
@@ -106,13 +106,13 @@ Module Module2
             MSG = Join(Con, ".")
 
             ' ASCII encoding turns any non-ASCII character into "?".
-            My.Computer.FileSystem.WriteAllText(MSG, TestoEMP & Chr(13) & Chr(10) & Proposta, False, System.Text.Encoding.ASCII)
-            MsgBox("Creato Libretto " & Chr(13) & Chr(10) & MSG, vbExclamation)
+            My.Computer.FileSystem.WriteAllText(MSG, TestoEMP & vbCrLf & Proposta, False, System.Text.Encoding.ASCII)
+            MsgBox("Creato Libretto " & vbCrLf & MSG, vbExclamation)
             ' With no proposal the routine always stops here, whether or not the booklet editor is
             ' opened.
             If Proposta = "" Then
-                If MsgBox("Proposta non trovata!" & Chr(13) & Chr(10) & "Vuoi Editare il Libretto delle Misure?", vbYesNo) = vbYes Then
-                    My.Computer.FileSystem.WriteAllText(CartellaOK_Geo & "\provviso.txt", TestoEMP & Chr(13) & Chr(10) & Proposta, False, System.Text.Encoding.ASCII)
+                If MsgBox("Proposta non trovata!" & vbCrLf & "Vuoi Editare il Libretto delle Misure?", vbYesNo) = vbYes Then
+                    My.Computer.FileSystem.WriteAllText(CartellaOK_Geo & "\provviso.txt", TestoEMP & vbCrLf & Proposta, False, System.Text.Encoding.ASCII)
                     ModuloDaAttivare = "OK_GeoLibretti.EXE"
                     AttivaModulo()
                     Exit Sub
@@ -128,7 +128,7 @@ Module Module2
                 Con = Split(Modulistica, "6|ESTRATTO DI MAPPA|")
                 TestoEMP = Con(0)
                 If UBound(Con) < 1 Then
-                    If MsgBox("Proposta non trovata!" & Chr(13) & Chr(10) & "Vuoi Editare il Libretto delle Misure?", vbYesNo) = vbYes Then
+                    If MsgBox("Proposta non trovata!" & vbCrLf & "Vuoi Editare il Libretto delle Misure?", vbYesNo) = vbYes Then
                         My.Computer.FileSystem.WriteAllText(CartellaOK_Geo & "\provviso.txt", Modulistica, False, System.Text.Encoding.ASCII)
                         ModuloDaAttivare = "OK_GeoLibretti.EXE"
                         AttivaModulo()
@@ -146,7 +146,7 @@ Module Module2
         End If
         Form1.ListBox2.Items.Clear()
         Form1.ListBox1.Items.Clear()
-        path = Split(TestoEMP, Chr(13) & Chr(10))
+        path = Split(TestoEMP, vbCrLf)
         path1 = path(0)
         path = Split(path1, "|")
 
@@ -168,10 +168,10 @@ Module Module2
         EMP = path(0)
         If UBound(path) > 0 Then
             Proposta = path(1)
-            SplitProposta = Split(Proposta, Chr(13) & Chr(10))
+            SplitProposta = Split(Proposta, vbCrLf)
         End If
 
-        path = Split(EMP, Chr(13) & Chr(10))
+        path = Split(EMP, vbCrLf)
 
         ' The last element is skipped because text ending in a line break leaves it empty. A type
         ' 8 line is kept only when its second field appears between pipes in the proposal.
@@ -185,12 +185,12 @@ Module Module2
 
         Next
 
-        path = Split(Proposta, Chr(13) & Chr(10))
+        path = Split(Proposta, vbCrLf)
         ' Element 0 is the rest of the marker line, and the last element is empty.
         For j = 1 To UBound(path) - 1
             Form1.ListBox1.Items.Add(path(j))
         Next
-        path = Split(EMP, Chr(13) & Chr(10))
+        path = Split(EMP, vbCrLf)
         ' The closing line of the extract is taken as the last non-empty line. It is replaced
         ' later if a matching extract with an image is found.
         Form1.ListBox1.Items.Add(path(UBound(path) - 1))
@@ -219,7 +219,7 @@ Module Module2
         End If
 
         If NomeEstratto = "" Then
-            If MsgBox("Non è stato trovato l'Estratto associato a questa Proposta di Aggiornamento." & Chr(13) & Chr(10) & Chr(13) & Chr(10) & "Vuoi Associare un altro Estratto?", vbYesNo) = vbYes Then
+            If MsgBox("Non è stato trovato l'Estratto associato a questa Proposta di Aggiornamento." & vbCrLf & vbCrLf & "Vuoi Associare un altro Estratto?", vbYesNo) = vbYes Then
                 ' The old result file is deleted first, so a stale answer is not read after the
                 ' tool exits.
                 If Dir(CartellaOK_Geo & "\TEMP\ESTRATTOASSOCIATO.txt") <> "" Then
@@ -250,7 +250,7 @@ Module Module2
                 path2(UBound(path2)) = "EMP"
                 C1 = Join(path2, ".")
                 path1 = My.Computer.FileSystem.ReadAllText(C1)
-                path = Split(path1, Chr(13) & Chr(10))
+                path = Split(path1, vbCrLf)
                 Form1.ListBox1.Items(Form1.ListBox1.Items.Count - 1) = path(UBound(path) - 1)
             Else
                 ' An extract with no image beside it gets the blank image, as no extract does.
@@ -266,7 +266,7 @@ Module Module2
 
         path1 = ""
         For j = 0 To Form1.ListBox1.Items.Count - 1
-            path1 = path1 & Form1.ListBox1.Items.Item(j) & Chr(13) & Chr(10)
+            path1 = path1 & Form1.ListBox1.Items.Item(j) & vbCrLf
         Next
 
         path2 = Split(Comando, ".")
