@@ -16,11 +16,8 @@ Partial Public Class Form1
 
         Dim Nord As String
         Dim RecordLista As String
-        Dim RecordPart As String
         Dim Est As Double
         Dim a As Double
-        Dim AltroA As String
-        Dim StringaX As String
         Dim StringaY As String
         Dim w As Long
         Dim K As Long
@@ -29,19 +26,7 @@ Partial Public Class Form1
         Dim Y As Long
         Dim NomeBase As String
         Dim LayerPerModificare As String
-
-        Dim PartXX As Double
-        Dim PartYY As Double
-
-        Dim ElencoPClienti As New List(Of String)
-        Dim ALAYER As Object
-        Dim Linea As String
-        Dim N As Long
         Dim Dato As Object
-        Dim Dato1 As Object
-        Dim KALAYER As String
-
-        Dim TIPO As Long
 
 
         ' DXFPERMESSI is set to -1 below, so the permission works once. Later calls need Logato of
@@ -97,12 +82,9 @@ Partial Public Class Form1
 
         Dim PLano As Integer
 
-        Dim pppppp As Long
-
         ' A first line holding PLANIMETRIA turns on plan mode. Canonical layers and point labels
         ' are skipped, and polygons go to DOCFA_POLIGONI.
-        pppppp = InStr(LLL(0), "PLANIMETRIA")
-        If pppppp > 0 Then
+        If InStr(LLL(0), "PLANIMETRIA") > 0 Then
             PLano = 1
         End If
 
