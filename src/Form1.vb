@@ -14,10 +14,9 @@ Partial Public Class Form1
         Dim Stringa As String
         Dim KK As Long
 
-        Dim Nord As String
+        Dim Nord As Double
         Dim RecordLista As String
         Dim Est As Double
-        Dim a As Double
         Dim StringaY As String
         Dim w As Long
         Dim K As Long
@@ -113,7 +112,7 @@ Partial Public Class Form1
             Label2.Text = "0"
 
             ' Without a framing record, the origin is 0,0 at scale 1.
-            TempScalaDXF = "1"
+            TempScalaDXF = 1
 
             MsgBox("INQUADRAMENTO ASSENTE" & vbCrLf & "E' stato creato un inquadramento sull'origine degli assi.")
         End If
@@ -650,24 +649,24 @@ Partial Public Class Form1
         Stringa = Riga(0)
 
 
-        Dim PuntoN, PuntoE, PuntoS, PuntoW, PuntoNE, PuntoNW, PuntoSE, PuntoSW, CN, CE As Double
+        Dim PuntoW, PuntoE, PuntoS, PuntoN, CentroX, CentroY As Double
 
 
-        PuntoN = Val(Label2.Text)
-        PuntoW = Val(Label1.Text)
+        PuntoW = Val(Label2.Text)
+        PuntoN = Val(Label1.Text)
 
         ' Label3 and Label4 are image sizes scaled to drawing units. Y decreases downward from the
         ' origin.
         PuntoE = Val(Label2.Text) + Val(Label3.Text) * TempScalaDXF
         PuntoS = Val(Label1.Text) + Val(Label4.Text) * TempScalaDXF * (-1)
 
-        CN = (PuntoN + PuntoE) / 2
-        CE = (PuntoS + PuntoW) / 2
+        CentroX = (PuntoW + PuntoE) / 2
+        CentroY = (PuntoS + PuntoN) / 2
 
         Est = Val(Label2.Text)
         ' The image insertion point is the lower-left corner, which is the top minus the scaled
         ' height.
-        a = Val(Label1.Text) + Val(Label4.Text) * (-1) * TempScalaDXF
+        Nord = Val(Label1.Text) + Val(Label4.Text) * (-1) * TempScalaDXF
 
 
         For w = 0 To ListBox1.Items.Count - 1
@@ -689,7 +688,7 @@ Partial Public Class Form1
             End If
 
             If InStr(ListBox1.Items(w), "'NORD INSERIMENTO") > 0 Then
-                ListBox1.Items(w) = Trim(Replace(Format(a, "#######0.000000"), ",", "."))
+                ListBox1.Items(w) = Trim(Replace(Format(Nord, "#######0.000000"), ",", "."))
             End If
 
 
@@ -707,26 +706,25 @@ Partial Public Class Form1
 
 
             If InStr(ListBox1.Items(w), "'CENTROX") > 0 Then
-                ListBox1.Items(w) = Trim(Replace(Format(CN, "#######0.000000"), ",", "."))
+                ListBox1.Items(w) = Trim(Replace(Format(CentroX, "#######0.000000"), ",", "."))
             End If
 
             If InStr(ListBox1.Items(w), "'CENTROY") > 0 Then
-                ListBox1.Items(w) = Trim(Replace(Format(CE, "#######0.000000"), ",", "."))
+                ListBox1.Items(w) = Trim(Replace(Format(CentroY, "#######0.000000"), ",", "."))
             End If
 
 
             If InStr(ListBox1.Items(w), "'EXTMINX") > 0 Then
-                ListBox1.Items(w) = Trim(Replace(Format((PuntoN), "#######0.000000"), ",", "."))
+                ListBox1.Items(w) = Trim(Replace(Format(PuntoW, "#######0.000000"), ",", "."))
             End If
             If InStr(ListBox1.Items(w), "'EXTMINY") > 0 Then
-                ListBox1.Items(w) = Trim(Replace(Format((PuntoS), "#######0.000000"), ",", "."))
+                ListBox1.Items(w) = Trim(Replace(Format(PuntoS, "#######0.000000"), ",", "."))
             End If
             If InStr(ListBox1.Items(w), "'EXTMAXX") > 0 Then
-                ListBox1.Items(w) = Trim(Replace(Format((PuntoE), "#######0.000000"), ",", "."))
+                ListBox1.Items(w) = Trim(Replace(Format(PuntoE, "#######0.000000"), ",", "."))
             End If
             If InStr(ListBox1.Items(w), "'EXTMAXY") > 0 Then
-                ' The maximum Y is the top edge, PuntoW.
-                ListBox1.Items(w) = Trim(Replace(Format((PuntoW), "#######0.000000"), ",", "."))
+                ListBox1.Items(w) = Trim(Replace(Format(PuntoN, "#######0.000000"), ",", "."))
             End If
 
         Next w
