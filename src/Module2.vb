@@ -19,7 +19,7 @@ Module Module2
     ''' </summary>
     Sub EsplodiPDFPubblico()
         Dim path As Object
-        Dim MSG As String
+        Dim PathDAT As String
         Dim path1 As String
         Dim path2 As Object
         Dim C1 As String = ""
@@ -103,11 +103,11 @@ Module Module2
             Next
 
             Con(UBound(Con)) = "DAT"
-            MSG = Join(Con, ".")
+            PathDAT = Join(Con, ".")
 
             ' ASCII encoding turns any non-ASCII character into "?".
-            My.Computer.FileSystem.WriteAllText(MSG, TestoEMP & vbCrLf & Proposta, False, System.Text.Encoding.ASCII)
-            MsgBox("Creato Libretto " & vbCrLf & MSG, vbExclamation)
+            My.Computer.FileSystem.WriteAllText(PathDAT, TestoEMP & vbCrLf & Proposta, False, System.Text.Encoding.ASCII)
+            MsgBox("Creato Libretto " & vbCrLf & PathDAT, vbExclamation)
             ' With no proposal the routine always stops here, whether or not the booklet editor is
             ' opened.
             If Proposta = "" Then
